@@ -384,7 +384,7 @@ Partial Public Class Form1
                     Dim moDrive = New ListViewItem(drive.Name)
                     moDrive.SubItems.Add(drive.DriveType.ToString())
 
-                    Dim searcher = New ManagementObjectSearcher("SELECT * FROM Win32_DiskDrive WHERE DeviceID = """ & drive.Name.Substring(0, 2) & """")
+                    Dim searcher = New ManagementObjectSearcher("SELECT * FROM Win32_DiskDrive WHERE DeviceID = """ & Strings.Left(drive.Name, 2) & """")
                     Dim collection = searcher.Get()
                     For Each queryObj As ManagementObject In collection
                         moDrive.SubItems.Add(queryObj("Manufacturer").ToString())

@@ -60,7 +60,7 @@ Public Class Update_Panel
     Private Sub Net_Check_Tick(sender As Object, e As EventArgs) Handles Net_Check.Tick
         Try
             Net_Check.Stop()
-            My.Computer.Network.Ping("raw.githubusercontent.com")
+            My.Computer.Network.Ping(New Uri(My.Settings.Update_Url).Host)
             Net_Download.Start()
         Catch ex As Exception
         End Try
@@ -79,12 +79,12 @@ Public Class Update_Panel
             AddHandler WC69.DownloadProgressChanged, AddressOf DownloadProgressCallback
             AddHandler WC69.DownloadFileCompleted, AddressOf DownloadCompletedCallback
 
-            Dim WC69uri As New Uri("https://raw.githubusercontent.com/example-dev/AltaTra/main/AltaTra.exe.config")
-            Dim WC69uri0 As New Uri("https://raw.githubusercontent.com/example-dev/AltaTra/main/AltaTra.exe.manifest")
+            Dim WC69uri As New Uri(My.Settings.Update_Url & "AltaTra.exe.config")
+            Dim WC69uri0 As New Uri(My.Settings.Update_Url & "AltaTra.exe.manifest")
             WC69.DownloadFile(WC69uri, ".\app.cache\AltaTra.exe.config")
             WC69.DownloadFile(WC69uri0, ".\app.cache\AltaTra.exe.manifest")
-            Dim uri As New Uri("https://raw.githubusercontent.com/example-dev/AltaTra/main/Update.ini")
-            Dim uri0 As New Uri("https://raw.githubusercontent.com/example-dev/AltaTra/main/Update.ini")
+            Dim uri As New Uri(My.Settings.Update_Url & "Update.ini")
+            Dim uri0 As New Uri(My.Settings.Update_Url & "Update.ini")
             Dim filePath As String = ".\app.cache\Update.ini"
             ' CB1.Text is converted implicitly, so non-numeric text throws and lands in the
             ' Error-Log branch. Example: "100000000" gives 100000000 * 8 / 1000000 = 800.

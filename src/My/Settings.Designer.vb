@@ -39,6 +39,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://raw.githubusercontent.com/example-dev/AltaTra/main/")>  _
+        Public ReadOnly Property Update_Url() As String
+            Get
+                Return CType(Me("Update_Url"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -1,0 +1,66 @@
+''' <summary>The drive list of the Speicher tab and Drive_Format, through the stand-ins in stubs/bin.</summary>
+Public Class DriveTests
+    Inherits FormTest
+
+    Private Shared Function ShowDrives() As AltaTra.Form1
+        Dim form = StartForm1()
+        form.MTC1.SelectedTab = form.TabPage4
+        form.MB3.PerformClick()
+        Assert.True(WaitFor(Function() form.ListView1.Items.Count > 0))
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub List_ShowsThisMachinesDriveWithTypeAndSizes()
+        Dim drive = DriveInfo.GetDrives().First(Function(d) d.IsReady AndAlso (d.DriveType = DriveType.Fixed OrElse d.DriveType = DriveType.Removable))
+        Dim item = ShowDrives().ListView1.Items(0)
+
+        Assert.Equal(drive.Name, item.Text)
+        Assert.Equal(drive.DriveType.ToString(), item.SubItems(1).Text)
+        Assert.EndsWith(" GB", item.SubItems(2).Text)
+        Assert.Equal(Math.Round(drive.TotalSize / 1024 / 1024 / 1024, 2) & " GB", item.SubItems(3).Text)
+    End Sub
+
+    <Fact>
+    Public Sub SelectingADrive_EnablesFormatierenWhichOpensDriveFormat()
+        Dim form = ShowDrives()
+        Assert.False(form.MB2.Enabled)
+        form.ListView1.Items(0).Selected = True
+        Assert.True(form.MB2.Enabled)
+
+        form.MB2.PerformClick()
+        Dim dialog = AltaTra.My.MyProject.Forms.Drive_Format
+        Assert.True(dialog.Visible)
+        Assert.Equal("NTFS", dialog.CB_Format.Text)
+        Assert.Equal("GPT", dialog.CB_Type.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Starten_WithADrive_ReportsSuccessAndRefreshesTheList()
+        Dim form = ShowDrives()
+        Dim dialog = AltaTra.My.MyProject.Forms.Drive_Format
+        dialog.Show()
+        dialog.CB_Pfad.Text = "C:\"
+        form.ListView1.Items.Add("marker")
+        Using dialogs As New Dialogs(Nothing, "MessageBoxForm")
+            dialog.MB1.PerformClick()
+            Assert.Equal({"MessageBoxForm: Das Laufwerk C:\ wurde erfolgreich in NTFS formatiert."}, dialogs.Seen)
+        End Using
+        Assert.False(dialog.Visible)
+        Assert.True(WaitFor(Function() form.ListView1.Items.Count > 0 AndAlso form.ListView1.Items(0).Text <> "marker"))
+    End Sub
+
+    <Fact>
+    Public Sub Starten_WithoutADrive_ReportsAndLogsTheError()
+        ShowDrives()
+        Dim dialog = AltaTra.My.MyProject.Forms.Drive_Format
+        dialog.Show()
+        dialog.CB_Pfad.SelectedIndex = -1
+        Using dialogs As New Dialogs(Nothing, "MessageBoxForm")
+            dialog.MB1.PerformClick()
+            Assert.StartsWith("MessageBoxForm: Fehler aufgetreten beim Formatieren des Laufwerks . Fehlercode: 1", Assert.Single(dialogs.Seen))
+        End Using
+        Assert.True(dialog.Visible)
+        Assert.Contains("=Software_Format_Process", File.ReadAllText(".\app.cache\Error_Log.ini"))
+    End Sub
+End Class
