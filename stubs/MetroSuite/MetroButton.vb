@@ -3,9 +3,6 @@
 Public Class MetroButton
     Inherits Button
 
-    Private hovered As Boolean
-    Private pressed As Boolean
-
     Public Property DefaultColor As Color = Color.White
     Public Property HoverColor As Color = Color.LightGray
     Public Property PressedColor As Color = Color.Gray
@@ -16,33 +13,10 @@ Public Class MetroButton
     Public Property RoundingArc As Integer
     Public Property Style As Design.Style
 
-    Protected Overrides Sub OnMouseEnter(e As EventArgs)
-        hovered = True
-        Invalidate()
-        MyBase.OnMouseEnter(e)
-    End Sub
-
-    Protected Overrides Sub OnMouseLeave(e As EventArgs)
-        hovered = False
-        pressed = False
-        Invalidate()
-        MyBase.OnMouseLeave(e)
-    End Sub
-
-    Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
-        pressed = True
-        Invalidate()
-        MyBase.OnMouseDown(e)
-    End Sub
-
-    Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
-        pressed = False
-        Invalidate()
-        MyBase.OnMouseUp(e)
-    End Sub
-
+    ' A Button repaints itself whenever the mouse enters, leaves, presses or releases it.
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
-        Dim fill As Color = If(Not Enabled, DisabledColor, If(pressed, PressedColor, If(hovered, HoverColor, DefaultColor)))
+        Dim hovered As Boolean = ClientRectangle.Contains(PointToClient(MousePosition))
+        Dim fill As Color = If(Not Enabled, DisabledColor, If(hovered AndAlso MouseButtons = MouseButtons.Left, PressedColor, If(hovered, HoverColor, DefaultColor)))
         Dim bounds As New Rectangle(0, 0, Width - 1, Height - 1)
         Using brush As New SolidBrush(fill), pen As New Pen(BorderColor)
             e.Graphics.FillRectangle(brush, bounds)
