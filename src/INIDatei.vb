@@ -28,7 +28,7 @@ Module INIDatei
         Dim lines As New List(Of String)
         If IO.File.Exists(lpFileName) Then lines.AddRange(IO.File.ReadAllLines(lpFileName))
         Dim entry As String = lpKeyName & "=" & lpString
-        Dim insertAt As Integer = -1
+        Dim insertAt As Integer
         Dim index As Integer = FindKey(lines.ToArray(), lpAppName, lpKeyName, insertAt)
         If index >= 0 Then
             lines(index) = entry
