@@ -35,8 +35,8 @@ Public Class DriveTests
         Assert.Equal("GPT", dialog.CB_Type.Text)
     End Sub
 
-    <Fact>
-    Public Sub Starten_WithADrive_ReportsSuccessAndRefreshesTheList()
+    ''' <summary>Clicks "Starten" in Drive_Format with a drive: success, a refreshed list, the dialog closed.</summary>
+    Private Shared Sub StartenWithADrive()
         Dim form = ShowDrives()
         Dim dialog = AltaTra.My.MyProject.Forms.Drive_Format
         dialog.Show()
@@ -50,17 +50,43 @@ Public Class DriveTests
         Assert.True(WaitFor(Function() form.ListView1.Items.Count > 0 AndAlso form.ListView1.Items(0).Text <> "marker"))
     End Sub
 
-    <Fact>
-    Public Sub Starten_WithoutADrive_ReportsAndLogsTheError()
+    ''' <summary>Clicks "Starten" in Drive_Format without a drive: the error with its code, logged, the dialog open.</summary>
+    Private Shared Sub StartenWithoutADrive()
         ShowDrives()
         Dim dialog = AltaTra.My.MyProject.Forms.Drive_Format
         dialog.Show()
         dialog.CB_Pfad.SelectedIndex = -1
         Using dialogs As New Dialogs(Nothing, "MessageBoxForm")
             dialog.MB1.PerformClick()
-            Assert.StartsWith("MessageBoxForm: Fehler aufgetreten beim Formatieren des Laufwerks . Fehlercode: 1", Assert.Single(dialogs.Seen))
+            Assert.StartsWith("MessageBoxForm: Fehler aufgetreten beim Formatieren des Laufwerks . Fehlercode: 1" & vbCrLf, Assert.Single(dialogs.Seen))
         End Using
         Assert.True(dialog.Visible)
         Assert.Contains("=Software_Format_Process", File.ReadAllText(".\app.cache\Error_Log.ini"))
+    End Sub
+
+    <Fact>
+    Public Sub Starten_WithADrive_ReportsSuccessAndRefreshesTheList()
+        StartenWithADrive()
+    End Sub
+
+    <Fact>
+    Public Sub Starten_WithoutADrive_ReportsAndLogsTheError()
+        StartenWithoutADrive()
+    End Sub
+
+    <Fact>
+    Public Sub Starten_WithoutPowerShell_FormatsThroughDiskpart()
+        Dim original = Environment.GetEnvironmentVariable("PATH")
+        Dim folders = original.Split(Path.PathSeparator)
+        Dim tools = Directory.CreateDirectory("tools").FullName
+        Dim diskpart = folders.Select(Function(folder) Path.Combine(folder, "diskpart.exe")).First(Function(candidate) File.Exists(candidate))
+        File.Copy(diskpart, Path.Combine(tools, "diskpart.exe"))
+        Environment.SetEnvironmentVariable("PATH", String.Join(Path.PathSeparator, {tools}.Concat(folders.Where(Function(folder) Not File.Exists(Path.Combine(folder, "powershell.exe"))))))
+        Try
+            StartenWithoutADrive()
+            StartenWithADrive()
+        Finally
+            Environment.SetEnvironmentVariable("PATH", original)
+        End Try
     End Sub
 End Class
