@@ -31,10 +31,11 @@ Public MustInherit Class FormTest
         Return True
     End Function
 
+    ''' <summary>Reads an INI value as the program does, through Update_Panel.INI_ReadValueFromFile.</summary>
     Protected Shared Function Ini(ByVal file As String, ByVal section As String, ByVal key As String) As String
-        Dim buffer As String = Space(1024)
-        Dim count = AltaTra.INIDatei.GetPrivateProfileString(section, key, "", buffer, buffer.Length, file)
-        Return buffer.Substring(0, count)
+        Using reader As New AltaTra.Update_Panel
+            Return reader.INI_ReadValueFromFile(section, key, "", file)
+        End Using
     End Function
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
