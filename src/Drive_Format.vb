@@ -81,9 +81,11 @@ Public Class Drive_Format
             Dim desiredPartitionStyle As String = CB_Type.Text
 
             ' This clears the whole disk that holds the selected drive letter, not just that
-            ' partition, then re-initialises it as GPT or MBR from CB_Type. Doubled braces yield
-            ' literal braces in the interpolated string.
-            Dim formatCommand As String = $"Get-Disk | Where-Object {{ $_.Number -eq (Get-Partition -DriveLetter '{selectedDrive}').DiskNumber }} | Clear-Disk -RemoveData -RemoveOEM | Initialize-Disk -PartitionStyle {desiredPartitionStyle} -PassThru | New-Partition -UseMaximumSize -DriveLetter {selectedDrive} | Format-Volume -FileSystem {desiredFormat} -Force"
+            ' partition, then re-initialises it as GPT or MBR from CB_Type. -DriveLetter takes the
+            ' letter alone, not the root "C:\". -Confirm:$false answers Clear-Disk's prompt, which
+            ' nobody sees in the hidden window, and -PassThru hands the disk on to Initialize-Disk.
+            ' Doubled braces yield literal braces in the interpolated string.
+            Dim formatCommand As String = $"Get-Disk | Where-Object {{ $_.Number -eq (Get-Partition -DriveLetter '{Strings.Left(selectedDrive, 1)}').DiskNumber }} | Clear-Disk -RemoveData -RemoveOEM -Confirm:$false -PassThru | Initialize-Disk -PartitionStyle {desiredPartitionStyle} -PassThru | New-Partition -UseMaximumSize -DriveLetter {Strings.Left(selectedDrive, 1)} | Format-Volume -FileSystem {desiredFormat} -Force"
 
             Dim formatProcess As New Process()
             formatProcess.StartInfo.FileName = "powershell.exe"
@@ -130,6 +132,8 @@ Public Class Drive_Format
                 formatProcess.StandardInput.WriteLine($"select volume {selectedDrive}")
                 formatProcess.StandardInput.WriteLine("format fs=" & desiredFormat & " label=USB quick")
                 formatProcess.StandardInput.WriteLine("exit")
+                ' Reading the output to its end keeps diskpart from blocking on a full pipe.
+                formatProcess.StandardOutput.ReadToEnd()
                 formatProcess.WaitForExit()
 
                 ' Überprüfen, ob das Formatieren erfolgreich war

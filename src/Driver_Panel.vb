@@ -23,6 +23,7 @@ Public Class Driver_Panel
             My.Settings.Save()
             Me.Close()
         Catch ex As Exception
+            Me.Close()
         End Try
     End Sub
 End Class

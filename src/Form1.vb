@@ -101,6 +101,7 @@ Partial Public Class Form1
                 My.Settings.Save()
                 System.Windows.Forms.Application.Exit()
             End Try
+        Else
             Me.Text = My.Application.Info.Title & " (Administrator)"
         End If
     End Sub
@@ -222,8 +223,8 @@ Partial Public Class Form1
         End Try
 
         Try
-            ' WMI ticks every 375 ms and never stops. All five queries, including the board check
-            ' that can close the app, run on every tick.
+            ' WMI ticks every 375 ms until the board check opens No_OEM. All five queries,
+            ' including that check, which can close the app, run on every tick.
             WMI.Start()
         Catch ex As Exception
 
@@ -349,6 +350,8 @@ Partial Public Class Form1
             If Board_Manufacturer.ToString = "Gigabyte Technology Co., Ltd." Then
 
             Else
+                ' Stopped so that no further tick opens the dialog again while it shows.
+                WMI.Stop()
                 No_OEM.ShowDialog()
                 System.Windows.Forms.Application.Exit()
             End If
@@ -384,16 +387,20 @@ Partial Public Class Form1
                     Dim moDrive = New ListViewItem(drive.Name)
                     moDrive.SubItems.Add(drive.DriveType.ToString())
 
-                    Dim searcher = New ManagementObjectSearcher("SELECT * FROM Win32_DiskDrive WHERE DeviceID = """ & Strings.Left(drive.Name, 2) & """")
-                    Dim collection = searcher.Get()
-                    For Each queryObj As ManagementObject In collection
-                        moDrive.SubItems.Add(queryObj("Manufacturer").ToString())
-                    Next
-
                     ' AvailableFreeSpace honours per-user quotas, so it can be smaller than the
                     ' total free space.
                     moDrive.SubItems.Add(ConvertBytesToGB(drive.AvailableFreeSpace) & " GB")
                     moDrive.SubItems.Add(ConvertBytesToGB(drive.TotalSize) & " GB")
+
+                    ' A disk drive's DeviceID names the physical drive, not a letter, so the
+                    ' letter leads to it through its partition. The maker goes under "Hersteller".
+                    Dim searcher = New ManagementObjectSearcher("ASSOCIATORS OF {Win32_LogicalDisk.DeviceID='" & Strings.Left(drive.Name, 2) & "'} WHERE AssocClass = Win32_LogicalDiskToPartition")
+                    Dim collection = searcher.Get()
+                    For Each partition As ManagementObject In collection
+                        For Each queryObj As ManagementObject In New ManagementObjectSearcher("ASSOCIATORS OF {Win32_DiskPartition.DeviceID='" & partition("DeviceID").ToString() & "'} WHERE AssocClass = Win32_DiskDriveToDiskPartition").Get()
+                            moDrive.SubItems.Add(queryObj("Manufacturer").ToString())
+                        Next
+                    Next
 
                     ListView1.BackColor = Color.Chocolate
                     ListView1.Items.Add(moDrive)

@@ -19,14 +19,14 @@ Public Class MSG_Update
     Private Sub MB1_Click(sender As Object, e As EventArgs) Handles MB1.Click
         Try
 
-            ' If the browser fails to start, the catch skips saving settings and the dialog stays
-            ' open.
+            ' If the browser fails to start, the catch skips saving settings, says so and the
+            ' dialog stays open.
             Process.Start("https://downloads.example/AltaTra#update=new")
             My.Settings.Save()
             Me.Close()
             Me.Close()
         Catch ex As Exception
-
+            MessageBox.Show($"Ein Fehler ist aufgetreten: {ex.Message}" & vbCrLf & vbCrLf & "Bitte versuche es später erneut.")
         End Try
     End Sub
 

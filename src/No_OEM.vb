@@ -87,6 +87,7 @@ Public Class No_OEM
                 My.Settings.Save()
                 Application.Exit()
             End Try
+        Else
             Me.Text = My.Application.Info.Title & " (Administrator)"
         End If
     End Sub

@@ -54,8 +54,8 @@ Public Class Update_Panel
     End Sub
 
     ''' <summary>
-    ''' Stopping first makes this tick run once. Only an exception from Ping halts the chain and
-    ''' leaves the window open; a False result still starts the download.
+    ''' Stopping first makes this tick run once. The download starts whatever Ping gives, False or
+    ''' an exception when offline, so its error path logs the failure and closes the window.
     ''' </summary>
     Private Sub Net_Check_Tick(sender As Object, e As EventArgs) Handles Net_Check.Tick
         Try
@@ -63,6 +63,7 @@ Public Class Update_Panel
             My.Computer.Network.Ping(New Uri(My.Settings.Update_Url).Host)
             Net_Download.Start()
         Catch ex As Exception
+            Net_Download.Start()
         End Try
 
     End Sub
@@ -190,7 +191,7 @@ Public Class Update_Panel
                                 percentComplete = CInt(totalRead * 100 / contentLength.Value)
                             End If
 
-                            Dim delay As Integer = CInt((sw.ElapsedMilliseconds - (totalRead * 1000 / bytesPerSecond)))
+                            Dim delay As Integer = CInt(((totalRead * 1000 / bytesPerSecond) - sw.ElapsedMilliseconds))
 
                             If delay > 0 Then
                                 Await Task.Delay(delay)

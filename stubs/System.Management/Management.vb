@@ -1,6 +1,7 @@
 ' Stand-in for Windows' WMI (System.Management): answers the WQL that the program sends
-' (SELECT a, b FROM Class, SELECT * FROM Class, WHERE Prop = "value") from this machine's own
-' data. A class that the machine has no data for has no rows.
+' (SELECT a, b FROM Class, SELECT * FROM Class, WHERE Prop = "value", and ASSOCIATORS OF
+' {Class.DeviceID='key'} WHERE AssocClass = Class) from this machine's own data. A class that
+' the machine has no data for has no rows.
 Imports System.IO
 Imports System.Text.RegularExpressions
 
@@ -36,12 +37,6 @@ Namespace System.Management
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As ManagementObject
-            Get
-                Return rows(index)
-            End Get
-        End Property
-
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return rows.GetEnumerator()
         End Function
@@ -55,6 +50,8 @@ Namespace System.Management
         End Sub
 
         Public Function [Get]() As ManagementObjectCollection
+            Dim associated As Match = Regex.Match(query, "^\s*ASSOCIATORS\s+OF\s+\{\w+\.DeviceID\s*=\s*'(.*)'\}\s+WHERE\s+AssocClass\s*=\s*(\w+)\s*$", RegexOptions.IgnoreCase)
+            If associated.Success Then Return New ManagementObjectCollection(Associators(associated.Groups(2).Value, associated.Groups(1).Value))
             Dim m As Match = Regex.Match(query, "^\s*SELECT\s+(.+?)\s+FROM\s+(\w+)(?:\s+WHERE\s+(\w+)\s*=\s*([""'])(.*)\4)?\s*$", RegexOptions.IgnoreCase)
             If Not m.Success Then Throw New NotSupportedException("Unsupported WQL query: " & query)
             Dim columns As String() = Array.ConvertAll(m.Groups(1).Value.Split(","c), Function(c) c.Trim())
@@ -110,6 +107,31 @@ Namespace System.Management
                     Throw New NotSupportedException("Unsupported WMI class: " & className)
             End Select
             Return rows
+        End Function
+
+        ''' <summary>
+        ''' The objects linked to the one with the DeviceID key: a logical disk (a mount point here) to
+        ''' its partition (the block device mounted there), a partition to the disk drive that is or
+        ''' holds that block device.
+        ''' </summary>
+        Private Shared Function Associators(ByVal assocClass As String, ByVal key As String) As List(Of ManagementObject)
+            Dim result As New List(Of ManagementObject)
+            Select Case assocClass.ToLowerInvariant()
+                Case "win32_logicaldisktopartition"
+                    For Each line As String In ReadValue("/proc/mounts", "").Split(ControlChars.Lf)
+                        Dim fields As String() = line.Split(" "c)
+                        If fields.Length > 1 AndAlso fields(1) = key AndAlso fields(0).StartsWith("/dev/") Then result.Add(New ManagementObject(NewRow("DeviceID", fields(0))))
+                    Next
+                Case "win32_diskdrivetodiskpartition"
+                    Dim name As String = Path.GetFileName(key)
+                    For Each row As Dictionary(Of String, Object) In ReadClass("win32_diskdrive")
+                        Dim disk As String = "/sys/block/" & Path.GetFileName(CStr(row("DeviceID")))
+                        If Path.GetFileName(disk) = name OrElse Directory.Exists(Path.Combine(disk, name)) Then result.Add(New ManagementObject(row))
+                    Next
+                Case Else
+                    Throw New NotSupportedException("Unsupported WMI association: " & assocClass)
+            End Select
+            Return result
         End Function
 
         ''' <summary>Adds one row of /sys/class/dmi/id values (property, file pairs) when any exists.</summary>

@@ -11,7 +11,7 @@ Public Class DriveTests
     End Function
 
     <Fact>
-    Public Sub List_ShowsThisMachinesDriveWithTypeAndSizes()
+    Public Sub List_ShowsThisMachinesDriveWithTypeSizesAndMaker()
         Dim drive = DriveInfo.GetDrives().First(Function(d) d.IsReady AndAlso (d.DriveType = DriveType.Fixed OrElse d.DriveType = DriveType.Removable))
         Dim item = ShowDrives().ListView1.Items(0)
 
@@ -19,6 +19,8 @@ Public Class DriveTests
         Assert.Equal(drive.DriveType.ToString(), item.SubItems(1).Text)
         Assert.EndsWith(" GB", item.SubItems(2).Text)
         Assert.Equal(Math.Round(drive.TotalSize / 1024 / 1024 / 1024, 2) & " GB", item.SubItems(3).Text)
+        Assert.Equal(5, item.SubItems.Count)
+        Assert.NotEqual("", item.SubItems(4).Text)
     End Sub
 
     <Fact>
@@ -35,7 +37,7 @@ Public Class DriveTests
         Assert.Equal("GPT", dialog.CB_Type.Text)
     End Sub
 
-    ''' <summary>Clicks "Starten" in Drive_Format with a drive: success, a refreshed list, the dialog closed.</summary>
+    ''' <summary>Clicks "Starten" in Drive_Format with a drive: the volume formatted, success, a refreshed list, the dialog closed.</summary>
     Private Shared Sub StartenWithADrive()
         Dim form = ShowDrives()
         Dim dialog = AltaTra.My.MyProject.Forms.Drive_Format
@@ -46,6 +48,7 @@ Public Class DriveTests
             dialog.MB1.PerformClick()
             Assert.Equal({"MessageBoxForm: Das Laufwerk C:\ wurde erfolgreich in NTFS formatiert."}, dialogs.Seen)
         End Using
+        Assert.Equal({"C NTFS"}, File.ReadAllLines("disks.log"))
         Assert.False(dialog.Visible)
         Assert.True(WaitFor(Function() form.ListView1.Items.Count > 0 AndAlso form.ListView1.Items(0).Text <> "marker"))
     End Sub

@@ -73,6 +73,17 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
+    Public Sub Offline_LogsTheDownloadErrorAndClosesThePanel()
+        Dim panel = AltaTra.My.MyProject.Forms.Update_Panel
+        Using watchdog As New Timer With {.Interval = 15000, .Enabled = True}, dialogs As New Dialogs(Nothing, "MSG_Update")
+            AddHandler watchdog.Tick, Sub() panel.Close()
+            SearchUpdate("http://update.invalid/")
+            Assert.True(WaitFor(Function() dialogs.Seen.Count > 0))
+        End Using
+        Assert.Contains("=Software_Update_Download_Process", File.ReadAllText(".\app.cache\Error_Log.ini"))
+    End Sub
+
+    <Fact>
     Public Sub DeveloperLink_WithoutInternet_ShowsNoConnection()
         Dim form = StartForm1()
         Using dialogs As New Dialogs(Nothing, "MessageBoxForm")
