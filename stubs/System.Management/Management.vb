@@ -125,8 +125,8 @@ Namespace System.Management
                 Case "win32_diskdrivetodiskpartition"
                     Dim name As String = Path.GetFileName(key)
                     For Each row As Dictionary(Of String, Object) In ReadClass("win32_diskdrive")
-                        Dim disk As String = "/sys/block/" & Path.GetFileName(CStr(row("DeviceID")))
-                        If Path.GetFileName(disk) = name OrElse Directory.Exists(Path.Combine(disk, name)) Then result.Add(New ManagementObject(row))
+                        Dim disk As String = Path.GetFileName(CStr(row("DeviceID")))
+                        If disk = name OrElse Directory.Exists(Path.Combine("/sys/block", disk, name)) Then result.Add(New ManagementObject(row))
                     Next
                 Case Else
                     Throw New NotSupportedException("Unsupported WMI association: " & assocClass)

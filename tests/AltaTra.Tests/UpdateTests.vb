@@ -63,24 +63,28 @@ Public Class UpdateTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub NoServer_LogsTheDownloadError()
-        Using dialogs As New Dialogs(Nothing, "MSG_Update")
-            SearchUpdate($"http://127.0.0.1:{FreePort()}/")
+    ''' <summary>
+    ''' Searches at url and expects the download error logged and MSG_Update shown once Update_Panel
+    ''' closed by itself. A panel still open after 15 s is closed, so the test fails instead of hanging.
+    ''' </summary>
+    Private Shared Sub SearchLogsTheDownloadError(ByVal url As String)
+        Dim panel = AltaTra.My.MyProject.Forms.Update_Panel
+        Using watchdog As New Timer With {.Interval = 15000, .Enabled = True}, dialogs As New Dialogs(Nothing, "MSG_Update")
+            AddHandler watchdog.Tick, Sub() panel.Close()
+            SearchUpdate(url)
             Assert.True(WaitFor(Function() dialogs.Seen.Count > 0))
         End Using
         Assert.Contains("=Software_Update_Download_Process", File.ReadAllText(".\app.cache\Error_Log.ini"))
     End Sub
 
     <Fact>
+    Public Sub NoServer_LogsTheDownloadError()
+        SearchLogsTheDownloadError($"http://127.0.0.1:{FreePort()}/")
+    End Sub
+
+    <Fact>
     Public Sub Offline_LogsTheDownloadErrorAndClosesThePanel()
-        Dim panel = AltaTra.My.MyProject.Forms.Update_Panel
-        Using watchdog As New Timer With {.Interval = 15000, .Enabled = True}, dialogs As New Dialogs(Nothing, "MSG_Update")
-            AddHandler watchdog.Tick, Sub() panel.Close()
-            SearchUpdate("http://update.invalid/")
-            Assert.True(WaitFor(Function() dialogs.Seen.Count > 0))
-        End Using
-        Assert.Contains("=Software_Update_Download_Process", File.ReadAllText(".\app.cache\Error_Log.ini"))
+        SearchLogsTheDownloadError("http://update.invalid/")
     End Sub
 
     <Fact>
