@@ -76,16 +76,15 @@ Public Class Update_Panel
         Try
             Net_Check.Stop()
             Net_Download.Stop()
-            Dim WC69 As New WebClient
-            AddHandler WC69.DownloadProgressChanged, AddressOf DownloadProgressCallback
-            AddHandler WC69.DownloadFileCompleted, AddressOf DownloadCompletedCallback
+            Dim client As New WebClient
+            AddHandler client.DownloadProgressChanged, AddressOf DownloadProgressCallback
+            AddHandler client.DownloadFileCompleted, AddressOf DownloadCompletedCallback
 
-            Dim WC69uri As New Uri(My.Settings.Update_Url & "AltaTra.exe.config")
-            Dim WC69uri0 As New Uri(My.Settings.Update_Url & "AltaTra.exe.manifest")
-            WC69.DownloadFile(WC69uri, ".\app.cache\AltaTra.exe.config")
-            WC69.DownloadFile(WC69uri0, ".\app.cache\AltaTra.exe.manifest")
+            Dim configUri As New Uri(My.Settings.Update_Url & "AltaTra.exe.config")
+            Dim manifestUri As New Uri(My.Settings.Update_Url & "AltaTra.exe.manifest")
+            client.DownloadFile(configUri, ".\app.cache\AltaTra.exe.config")
+            client.DownloadFile(manifestUri, ".\app.cache\AltaTra.exe.manifest")
             Dim uri As New Uri(My.Settings.Update_Url & "Update.ini")
-            Dim uri0 As New Uri(My.Settings.Update_Url & "Update.ini")
             Dim filePath As String = ".\app.cache\Update.ini"
             ' CB1.Text is converted implicitly, so non-numeric text throws and lands in the
             ' Error-Log branch. Example: "100000000" gives 100000000 * 8 / 1000000 = 800.
@@ -93,7 +92,7 @@ Public Class Update_Panel
             Dim bufferSize As Integer = 8192
             Dim bytesTransferred As Integer = 0
 
-            Using response As Stream = WC69.OpenRead(uri)
+            Using response As Stream = client.OpenRead(uri)
                 Using fileStream As New FileStream(filePath, FileMode.Create)
                     Dim buffer As Byte() = New Byte(bufferSize - 1) {}
                     Dim bytesRead As Integer
@@ -104,7 +103,7 @@ Public Class Update_Panel
                         bytesTransferred += bytesRead
                         ' Rounded to Integer, 800 / 8192 gives 0, so no sleep happens. A sleep can
                         ' also only follow a short read.
-                        Dim delay As Integer = (bytesPerSecond / bufferSize) * 1
+                        Dim delay As Integer = bytesPerSecond / bufferSize
                         If bytesRead < bufferSize AndAlso delay > 0 Then
                             ' Warten, um die Bandbreite zu begrenzen
                             System.Threading.Thread.Sleep(delay)
@@ -116,7 +115,7 @@ Public Class Update_Panel
             ' the same second overwrites the first.
             WritePrivateProfileString("Update-Log", My.Computer.Clock.LocalTime.ToString, "0", ".\app.cache\Log.ini")
             App_Status.Text = "Starte ..."
-            WC69.DownloadFileAsync(uri, filePath)
+            client.DownloadFileAsync(uri, filePath)
         Catch ex As Exception
             WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString, "Software_Update_Download_Process", ".\app.cache\Error_Log.ini")
         End Try
@@ -139,8 +138,6 @@ Public Class Update_Panel
     Private Sub downloader_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles downloader.DownloadFileCompleted
         ' Überprüfen, ob Fehler aufgetreten sind
         If e.Error IsNot Nothing Then
-            Dim Version_Panel As String = INI_ReadValueFromFile("Build", "System", "", ".\Build.ini")
-            Dim Version_Edit As String = INI_ReadValueFromFile("Build", "Edit", "", ".\Build.ini")
             App_Status.Text = "Fehler beim Herunterladen der Datei: "
             Load_Logo.Visible = False
         Else
