@@ -70,7 +70,7 @@ Partial Public Class Form1
     Private Function ConvertBytesToGB(bytes As Long) As Double
         ' This divides by 1024³ and rounds to two places. Example: 500,107,862,016 bytes gives
         ' 465.76.
-        Return CDbl(Math.Round(bytes / 1024 / 1024 / 1024, 2))
+        Return Math.Round(bytes / 1024 / 1024 / 1024, 2)
     End Function
 
 
@@ -134,7 +134,7 @@ Partial Public Class Form1
             App_OSversion.Text = My.Computer.Info.OSVersion.ToString
         Catch ex As Exception
             MsgBox("Fehler: Es konnten keine Informationen über ihr Betriebssystem gefunden werden.", vbCritical + vbOKOnly, "Fehler")
-            WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString() & "", "No_System_Info", ".\app.cache\Error_Log.ini")
+            WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString(), "No_System_Info", ".\app.cache\Error_Log.ini")
         End Try
 
         Try
@@ -162,7 +162,7 @@ Partial Public Class Form1
             Dim value = INI_ReadValueFromFile("Speed", "Byte", "", ".\app.cache\Config\Speed.ini")
             ' Setting Text on this drop-down list selects the matching item, which raises
             ' SelectedIndexChanged and writes the value straight back to Speed.ini.
-            CB1.Text = INI_ReadValueFromFile("Speed", "Byte", "", ".\app.cache\Config\Speed.ini")
+            CB1.Text = value
             If CB1.Text = "" Then
                 CB1.Text = "128"
             End If
@@ -253,11 +253,11 @@ Partial Public Class Form1
                 Exit For
             Next
 
-            App_CPU.Text = cpuName.ToString
+            App_CPU.Text = cpuName
 
         Catch ex As Exception
             App_CPU.Text = "//"
-            WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString() & "", "No_CPU_Info", ".\app.cache\Error_Log.ini")
+            WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString(), "No_CPU_Info", ".\app.cache\Error_Log.ini")
         End Try
 
         Try
@@ -269,11 +269,11 @@ Partial Public Class Form1
                 Exit For
             Next
 
-            App_GPU.Text = gpuName.ToString
+            App_GPU.Text = gpuName
 
         Catch ex As Exception
             App_GPU.Text = "//"
-            WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString() & "", "No_GPU_Info", ".\app.cache\Error_Log.ini")
+            WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString(), "No_GPU_Info", ".\app.cache\Error_Log.ini")
         End Try
 
         Try
@@ -287,7 +287,7 @@ Partial Public Class Form1
                 Exit For
             Next
 
-            App_Board.Text = Board_Product.ToString & " (" & Board_Manufacturer.ToString & ")"
+            App_Board.Text = Board_Product & " (" & Board_Manufacturer & ")"
 
         Catch ex As Exception
             App_Board.Text = "//"
@@ -311,7 +311,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
             App_Board_SN.Text = "//"
-            WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString() & "", "No_Board_SerialNumber_Info", ".\app.cache\Error_Log.ini")
+            WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString(), "No_Board_SerialNumber_Info", ".\app.cache\Error_Log.ini")
         End Try
 
         Try
@@ -325,11 +325,11 @@ Partial Public Class Form1
                 Exit For
             Next
 
-            App_Bios.Text = Bios_Name.ToString & " " & Bios_Version.ToString
+            App_Bios.Text = Bios_Name & " " & Bios_Version
 
         Catch ex As Exception
             App_Bios.Text = "//"
-            WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString() & "", "No_Board_Bios_Info", ".\app.cache\Error_Log.ini")
+            WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString(), "No_Board_Bios_Info", ".\app.cache\Error_Log.ini")
         End Try
 
         Try
@@ -384,13 +384,13 @@ Partial Public Class Form1
                 ' Drives that are not ready are skipped, for example a card reader with no media.
                 ' Their size properties would throw.
                 If drive.IsReady AndAlso (drive.DriveType = DriveType.Fixed OrElse drive.DriveType = DriveType.Removable) Then
-                    Dim moDrive = New ListViewItem(drive.Name)
-                    moDrive.SubItems.Add(drive.DriveType.ToString())
+                    Dim driveItem = New ListViewItem(drive.Name)
+                    driveItem.SubItems.Add(drive.DriveType.ToString())
 
                     ' AvailableFreeSpace honours per-user quotas, so it can be smaller than the
                     ' total free space.
-                    moDrive.SubItems.Add(ConvertBytesToGB(drive.AvailableFreeSpace) & " GB")
-                    moDrive.SubItems.Add(ConvertBytesToGB(drive.TotalSize) & " GB")
+                    driveItem.SubItems.Add(ConvertBytesToGB(drive.AvailableFreeSpace) & " GB")
+                    driveItem.SubItems.Add(ConvertBytesToGB(drive.TotalSize) & " GB")
 
                     ' A disk drive's DeviceID names the physical drive, not a letter, so the
                     ' letter leads to it through its partition. The maker goes under "Hersteller".
@@ -398,18 +398,18 @@ Partial Public Class Form1
                     Dim collection = searcher.Get()
                     For Each partition As ManagementObject In collection
                         For Each queryObj As ManagementObject In New ManagementObjectSearcher("ASSOCIATORS OF {Win32_DiskPartition.DeviceID='" & partition("DeviceID").ToString() & "'} WHERE AssocClass = Win32_DiskDriveToDiskPartition").Get()
-                            moDrive.SubItems.Add(queryObj("Manufacturer").ToString())
+                            driveItem.SubItems.Add(queryObj("Manufacturer").ToString())
                         Next
                     Next
 
                     ListView1.BackColor = Color.Chocolate
-                    ListView1.Items.Add(moDrive)
+                    ListView1.Items.Add(driveItem)
                     Me.Cursor = Cursors.Default
                 End If
             Next
         Catch ex As Exception
             Me.Cursor = Cursors.Default
-            WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString() & "", "No_Drive_Info", ".\app.cache\Error_Log.ini")
+            WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString(), "No_Drive_Info", ".\app.cache\Error_Log.ini")
         End Try
 
     End Sub
@@ -470,7 +470,7 @@ Partial Public Class Form1
             Dim Version_Update = INI_ReadValueFromFile("AltaTra", "Version", "", ".\app.cache\Update.ini")
             ' The comparison is an exact string match against the four-part assembly version. A
             ' missing file or key gives "", so it also reports an update and opens MSG_Update.
-            If Version_Update.ToString = My.Application.Info.Version.ToString Then
+            If Version_Update = My.Application.Info.Version.ToString Then
                 App_Version.Text = "Version: " & My.Application.Info.Version.ToString & " (Aktuell.)"
 
             Else
@@ -479,12 +479,12 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
 
-            WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString() & "", "Software_Update_Process", ".\app.cache\Error_Log.ini")
+            WritePrivateProfileString("Error-Log", My.Computer.Clock.LocalTime.ToString(), "Software_Update_Process", ".\app.cache\Error_Log.ini")
         End Try
     End Sub
 
 
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB1.SelectedIndexChanged
+    Private Sub CB1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB1.SelectedIndexChanged
         Try
             WritePrivateProfileString("Speed", "Byte", CB1.Text, ".\app.cache\Config\Speed.ini")
         Catch ex As Exception
@@ -535,8 +535,8 @@ Partial Public Class Form1
                 Dim selectedItem As ListViewItem = ListView1.SelectedItems(0)
                 ' The first column holds the drive root, for example "C:\", and this is what
                 ' Drive_Format receives.
-                Dim Auswahl_CB1 As String = selectedItem.SubItems(0).Text
-                Drive_Format.CB_Pfad.Text = Auswahl_CB1
+                Dim Auswahl_Laufwerk As String = selectedItem.SubItems(0).Text
+                Drive_Format.CB_Pfad.Text = Auswahl_Laufwerk
                 Drive_Format.Show()
 
 
@@ -558,7 +558,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub MetroButton1_Click(sender As Object, e As EventArgs) Handles MB3.Click
+    Private Sub MB3_Click(sender As Object, e As EventArgs) Handles MB3.Click
         Try
             WMI_Drives.Start()
             ListView1.Items.Clear()
