@@ -24,7 +24,6 @@ Public Class MSG_Update
             Process.Start("https://downloads.example/AltaTra#update=new")
             My.Settings.Save()
             Me.Close()
-            Me.Close()
         Catch ex As Exception
             MessageBox.Show($"Ein Fehler ist aufgetreten: {ex.Message}" & vbCrLf & vbCrLf & "Bitte versuche es später erneut.")
         End Try
@@ -34,17 +33,16 @@ Public Class MSG_Update
         Try
             My.Settings.Save()
             Me.Close()
-            Me.Close()
         Catch ex As Exception
             Dim Sektion As String = "Error-Log"
             ' The key is the local time as text, so two failures within the same second share one
             ' key.
-            Dim Schluesssel As String = My.Computer.Clock.LocalTime.ToString & ""
-            Dim Wert As String = "" & "Software_Control_Exit_Process" & ""
+            Dim Schluessel As String = My.Computer.Clock.LocalTime.ToString
+            Dim Wert As String = "Software_Control_Exit_Process"
             ' The relative path resolves against the current working directory, not the program
             ' folder.
             Dim Datei As String = ".\app.cache\Error_Log.ini"
-            INIDatei.WritePrivateProfileString(Sektion, Schluesssel, Wert, Datei)
+            INIDatei.WritePrivateProfileString(Sektion, Schluessel, Wert, Datei)
         End Try
     End Sub
 End Class

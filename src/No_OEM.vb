@@ -42,12 +42,11 @@ Public Class No_OEM
         Dim Abfrage As String = "ASSOCIATORS OF {Win32_LogicalDisk.DeviceID='" & If(driveName, "").Replace("\", "\\").Replace("'", "\'") & "'} WHERE ResultClass=Win32_DiskDrive"
         Dim Ausgabe As ManagementObjectSearcher = New ManagementObjectSearcher(Abfrage)
 
-        Dim firstDiskDrive As ManagementObjectCollection = Ausgabe.Get()
+        Dim diskDrives As ManagementObjectCollection = Ausgabe.Get()
 
-        If firstDiskDrive.Count > 0 Then
-            Dim diskDriveObj As ManagementObject = CType(firstDiskDrive(0), ManagementObject)
-            Dim manufacturer As String = diskDriveObj("Manufacturer").ToString()
-            Return manufacturer
+        If diskDrives.Count > 0 Then
+            Dim diskDriveObj As ManagementObject = CType(diskDrives(0), ManagementObject)
+            Return diskDriveObj("Manufacturer").ToString()
         Else
             Return ""
         End If
