@@ -35,12 +35,12 @@ Public Class Drive_Format
     Function INI_ReadValueFromFile(ByVal strSection As String, ByVal strKey As String, ByVal strDefault As String, ByVal strFile As String) As String
         Dim strTemp As String
         strTemp = Space(1024)
-        Dim lngRC As Integer
-        lngRC = INIDatei.GetPrivateProfileString(strSection, strKey, strDefault, strTemp, strTemp.Length, strFile)
+        Dim intChars As Integer
+        intChars = INIDatei.GetPrivateProfileString(strSection, strKey, strDefault, strTemp, strTemp.Length, strFile)
 
         ' GetPrivateProfileString returns the count of characters copied, so this cuts off the
         ' space padding. Values are limited by the 1024-character buffer.
-        Return strTemp.Substring(0, lngRC)
+        Return strTemp.Substring(0, intChars)
 
     End Function
     Private Function ConvertBytesToGB(ByVal bytes As Long) As Double
